@@ -10,6 +10,8 @@ Partial Public Class Form1
     Dim iopagelimit As Integer
     Dim secl2 As String
     Dim chekakia As Boolean
+    ' The companion utilities that a1 to a9 start, beside this executable, in button order.
+    Dim mzUtilities() As String = {"MzGameBooster.exe", "MzCpuOptimizer.exe", "MzRamOptimizer.exe", "MzPcCleaner.exe", "MzRegistryDefrag.exe", "MzServicesManager.exe", "MzStartupManager.exe", "MzShutdownScheduler.exe", "MzPowerManager.exe"}
     Private Sub FormMeShown()
         Try
             ' A missing value defaults to "0", which counts as a first run. A non-numeric value
@@ -32,6 +34,18 @@ Partial Public Class Form1
 
         Call Load_Mz_Utilities_Icons()
 
+    End Sub
+
+    Private Sub Load_Mz_Utilities_Icons()
+        Dim buttons() As ComponentFactory.Krypton.Toolkit.KryptonButton = {a1, a2, a3, a4, a5, a6, a7, a8, a9}
+        For i As Integer = 0 To mzUtilities.Length - 1
+            ' A utility that is not beside the executable keeps its button without an icon.
+            Try
+                ImageList2.Images.Add(mzUtilities(i), Icon.ExtractAssociatedIcon(Application.StartupPath & "\" & mzUtilities(i)))
+                buttons(i).Values.Image = ImageList2.Images(mzUtilities(i))
+            Catch
+            End Try
+        Next
     End Sub
     ''' <summary>
     ''' kryptoncheckbox10_IoPage, ComboBox2_IoOptions and TextBox1_IoText write IOPageLockLimit by
