@@ -379,6 +379,7 @@ Partial Class Form1
         Me.ComboBox7.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox7.ForeColor = System.Drawing.Color.Black
         Me.ComboBox7.FormattingEnabled = True
+        Me.ComboBox7.Items.AddRange(New Object() {"Dial-up modem (56 Kbps)", "ISDN", "DSL / Cable", "LAN / T1 or faster"})
         Me.ComboBox7.Location = New System.Drawing.Point(168, 414)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -102,6 +102,7 @@ Partial Class Form1
         Me.ComboBox8.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox8.ForeColor = System.Drawing.Color.Black
         Me.ComboBox8.FormattingEnabled = True
+        Me.ComboBox8.Items.AddRange(New Object() {"Application Launch", "Boot", "Application Launch & Boot"})
         Me.ComboBox8.Location = New System.Drawing.Point(169, 241)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(199, 23)
@@ -162,6 +163,7 @@ Partial Class Form1
         Me.ComboBox6.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox6.ForeColor = System.Drawing.Color.Black
         Me.ComboBox6.FormattingEnabled = True
+        Me.ComboBox6.Items.AddRange(New Object() {"12.5 % (Windows default)", "25 %", "37.5 %", "50 %"})
         Me.ComboBox6.Location = New System.Drawing.Point(130, 363)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(326, 23)
@@ -172,6 +174,7 @@ Partial Class Form1
         Me.ComboBox5.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox5.ForeColor = System.Drawing.Color.Black
         Me.ComboBox5.FormattingEnabled = True
+        Me.ComboBox5.Items.AddRange(New Object() {"64", "128", "256", "512", "1024", "2048"})
         Me.ComboBox5.Location = New System.Drawing.Point(288, 64)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(80, 23)
@@ -209,6 +212,7 @@ Partial Class Form1
         Me.ComboBox2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Items.AddRange(New Object() {"4096", "16384", "65536", "262144", "393216", "Type a value"})
         Me.ComboBox2.Location = New System.Drawing.Point(288, 29)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -274,6 +278,7 @@ Partial Class Form1
         Me.ComboBox3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox3.ForeColor = System.Drawing.Color.Black
         Me.ComboBox3.FormattingEnabled = True
+        Me.ComboBox3.Items.AddRange(New Object() {"4096", "8192", "16384", "32768"})
         Me.ComboBox3.Location = New System.Drawing.Point(263, 30)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(199, 23)
@@ -283,6 +288,7 @@ Partial Class Form1
         Me.ComboBox4.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox4.ForeColor = System.Drawing.Color.Black
         Me.ComboBox4.FormattingEnabled = True
+        Me.ComboBox4.Items.AddRange(New Object() {"8192", "16384", "32768", "65535"})
         Me.ComboBox4.Location = New System.Drawing.Point(263, 63)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(199, 23)
@@ -391,6 +397,7 @@ Partial Class Form1
         Me.ComboBox1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Items.AddRange(New Object() {"64 KB", "128 KB", "256 KB", "512 KB", "1024 KB", "2048 KB", "4096 KB"})
         Me.ComboBox1.IntegralHeight = False
         Me.ComboBox1.Location = New System.Drawing.Point(259, 32)
         Me.ComboBox1.Name = "ComboBox1"

@@ -41,6 +41,7 @@ Partial Class Form1
         Me.ComboBox9.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox9.ForeColor = System.Drawing.Color.Black
         Me.ComboBox9.FormattingEnabled = True
+        Me.ComboBox9.Items.AddRange(New Object() {"Fast computer, fast connection", "Fast computer, slow connection", "Slow computer, fast connection", "Slow computer, slow connection"})
         Me.ComboBox9.Location = New System.Drawing.Point(155, 176)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -12,7 +12,7 @@ Partial Public Class Form1
     Dim chekakia As Boolean
     ' The companion utilities that a1 to a9 start, beside this executable, in button order.
     Dim mzUtilities() As String = {"MzGameBooster.exe", "MzCpuOptimizer.exe", "MzRamOptimizer.exe", "MzPcCleaner.exe", "MzRegistryDefrag.exe", "MzServicesManager.exe", "MzStartupManager.exe", "MzShutdownScheduler.exe", "MzPowerManager.exe"}
-    Private Sub FormMeShown()
+    Private Sub FormMeShown() Handles MyBase.Shown
         Try
             ' A missing value defaults to "0", which counts as a first run. A non-numeric value
             ' makes CInt throw, and the Catch skips the prompt.
@@ -33,6 +33,8 @@ Partial Public Class Form1
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools\EldaTo", "FormValue", "1")
 
         Call Load_Mz_Utilities_Icons()
+        ' Start-up is done: from now on the handlers write what the user changes.
+        chekakia = True
 
     End Sub
 
@@ -51,7 +53,7 @@ Partial Public Class Form1
     ''' kryptoncheckbox10_IoPage, ComboBox2_IoOptions and TextBox1_IoText write IOPageLockLimit by
     ''' the same rule: 0 when unchecked or when the box is empty, otherwise the box text.
     ''' </summary>
-    Private Sub kryptoncheckbox10_IoPage()
+    Private Sub kryptoncheckbox10_IoPage() Handles kryptoncheckbox10.CheckedChanged
         If kryptoncheckbox10.Checked = True Then
             ComboBox2.Enabled = True
             TextBox1.Enabled = True
@@ -83,7 +85,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox2_IoOptions()
+    Private Sub ComboBox2_IoOptions() Handles ComboBox2.SelectedIndexChanged
         ' Presets for IOPageLockLimit, each a multiple of 1024: 4096 is 4 × 1024, 16384 is 16 ×
         ' 1024, 65536 is 64 × 1024, 262144 is 256 × 1024 and 393216 is 384 × 1024. Index 5 clears
         ' the box so a value can be typed, and 0 is written until one is.
@@ -124,7 +126,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_IoText()
+    Private Sub TextBox1_IoText() Handles TextBox1.TextChanged
         If chekakia = True Then
             If kryptoncheckbox10.Checked = True Then
                 If TextBox1.Text = "" Then
@@ -142,7 +144,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub kryptoncheckbox31_Allocation()
+    Private Sub kryptoncheckbox31_Allocation() Handles kryptoncheckbox31.CheckedChanged
         If kryptoncheckbox31.Checked = True Then
             ComboBox5.Enabled = True
         Else
@@ -173,7 +175,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub ComboBox5_AllocOptions()
+    Private Sub ComboBox5_AllocOptions() Handles ComboBox5.SelectedIndexChanged
         ' Every listed index only checks the box. The value written is ComboBox5.Text itself, so
         ' each list entry must be numeric text.
         If ComboBox5.SelectedIndex = 0 Then
@@ -211,7 +213,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub kryptoncheckbox6_48bit()
+    Private Sub kryptoncheckbox6_48bit() Handles kryptoncheckbox6.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox6.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\atapi\Parameters", "EnableBigLba", "1", RegistryValueKind.DWord)
@@ -230,7 +232,7 @@ Partial Public Class Form1
     ''' This toggle and the next two write 1 when checked and 0 when unchecked. They never delete
     ''' the value.
     ''' </summary>
-    Private Sub kryptoncheckbox20_NTFSlastAccess()
+    Private Sub kryptoncheckbox20_NTFSlastAccess() Handles kryptoncheckbox20.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox20.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisableLastAccessUpdate", "1", RegistryValueKind.DWord)
@@ -240,7 +242,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub kryptoncheckbox19_83Filename()
+    Private Sub kryptoncheckbox19_83Filename() Handles kryptoncheckbox19.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox19.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem", "NtfsDisable8dot3NameCreation", "1", RegistryValueKind.DWord)
@@ -250,7 +252,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub kryptoncheckbox5_ExecPag()
+    Private Sub kryptoncheckbox5_ExecPag() Handles kryptoncheckbox5.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox5.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "DisablePagingExecutive", "1", RegistryValueKind.DWord)
@@ -260,7 +262,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub kryptoncheckbox4_AutoDlls()
+    Private Sub kryptoncheckbox4_AutoDlls() Handles kryptoncheckbox4.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox4.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", "AlwaysUnloadDLL", "1", RegistryValueKind.DWord)
@@ -274,7 +276,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub kryptoncheckbox3_Prefetch()
+    Private Sub kryptoncheckbox3_Prefetch() Handles kryptoncheckbox3.CheckedChanged
 
         If chekakia = True Then
             If kryptoncheckbox3.Checked = True Then
@@ -294,7 +296,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub ComboBox8_PrefetchOptions()
+    Private Sub ComboBox8_PrefetchOptions() Handles ComboBox8.SelectedIndexChanged
         ' Resets the displayed text to the label for each known index.
         If ComboBox8.SelectedIndex = 0 Then
             ComboBox8.Text = "Application Launch"
@@ -318,7 +320,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub kryptoncheckbox9_16bitApp()
+    Private Sub kryptoncheckbox9_16bitApp() Handles kryptoncheckbox9.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox9.Checked = True Then
                 ' No value kind is given, so the strings "yes" and "no" are stored as REG_SZ text,
@@ -333,7 +335,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub kryptoncheckbox18_UltraDMA()
+    Private Sub kryptoncheckbox18_UltraDMA() Handles kryptoncheckbox18.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox18.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", "EnableUDMA66", "1", RegistryValueKind.DWord)
@@ -348,7 +350,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub kryptoncheckbox21_Cmos()
+    Private Sub kryptoncheckbox21_Cmos() Handles kryptoncheckbox21.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox21.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl", "IRQ8Priority", "1", RegistryValueKind.DWord)
@@ -365,7 +367,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub kryptoncheckbox30_MFT()
+    Private Sub kryptoncheckbox30_MFT() Handles kryptoncheckbox30.CheckedChanged
         If kryptoncheckbox30.Checked = True Then
             ComboBox6.Enabled = True
         Else
@@ -388,7 +390,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub ComboBox6_MFTOptions()
+    Private Sub ComboBox6_MFTOptions() Handles ComboBox6.SelectedIndexChanged
         ' Indexes 0 to 3 map to reservation values 1 to 4. Any other index, including -1 for no
         ' selection, falls back to 1.
         If ComboBox6.SelectedIndex = 0 Then
@@ -415,7 +417,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub kryptoncheckbox17_CpuL2()
+    Private Sub kryptoncheckbox17_CpuL2() Handles kryptoncheckbox17.CheckedChanged
         If kryptoncheckbox17.Checked = True Then
             TextBox2.Enabled = True
             ComboBox1.Enabled = True

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' Writes ClearPageFileAtShutdown as DWORD 1 when checked and 0 when unchecked. This is a
     ''' machine-wide value, so it needs write access to HKEY_LOCAL_MACHINE.
     ''' </summary>
-    Private Sub kryptoncheckbox7_ClearPagefile()
+    Private Sub kryptoncheckbox7_ClearPagefile() Handles kryptoncheckbox7.CheckedChanged
         ' Every method in this form writes only while chekakia is True. When it is False the
         ' control can change freely and nothing reaches the registry.
         If chekakia = True Then
@@ -26,7 +26,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Writes the hung-application timeout from NumericUpDown1 for the current user.
     ''' </summary>
-    Private Sub NumericUpDown1_HungAppTime()
+    Private Sub NumericUpDown1_HungAppTime() Handles NumericUpDown1.ValueChanged
         If chekakia = True Then
             ' A negative value skips the write without any message, so the registry keeps its
             ' previous value.
@@ -39,7 +39,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub NumericUpDown2_KillAppTime()
+    Private Sub NumericUpDown2_KillAppTime() Handles NumericUpDown2.ValueChanged
         If chekakia = True Then
             ' Negative values are skipped the same way as in HungAppTime.
             If NumericUpDown2.Value >= 0 Then
@@ -50,7 +50,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub NumericUpDown3_KillServTime()
+    Private Sub NumericUpDown3_KillServTime() Handles NumericUpDown3.ValueChanged
         If chekakia = True Then
             ' Negative values are skipped here too.
             If NumericUpDown3.Value >= 0 Then
@@ -65,7 +65,7 @@ Partial Public Class Form1
     ''' Checked means auto-refresh on, which writes 0 to both values and unchecked writes 1. This is
     ''' the reverse of most check boxes here, where checked writes 1.
     ''' </summary>
-    Private Sub KryptonCheckBox126_WinAutoRefresh()
+    Private Sub KryptonCheckBox126_WinAutoRefresh() Handles KryptonCheckBox126.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox126.Checked = True Then
 
@@ -84,7 +84,7 @@ Partial Public Class Form1
     ''' Machine-wide value under Session Manager\Environment, written as DWORD 1 or 0. It needs
     ''' write access to HKEY_LOCAL_MACHINE.
     ''' </summary>
-    Private Sub KryptonCheckBox127_ShowDetails()
+    Private Sub KryptonCheckBox127_ShowDetails() Handles KryptonCheckBox127.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox127.Checked = True Then
 
@@ -98,7 +98,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same key and type as DEVMGR_SHOW_DETAILS. Checked writes 1 and unchecked writes 0.
     ''' </summary>
-    Private Sub KryptonCheckBox128_ShowHidden()
+    Private Sub KryptonCheckBox128_ShowHidden() Handles KryptonCheckBox128.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox128.Checked = True Then
 
@@ -109,7 +109,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub KryptonCheckBox129_DisDesktopClean()
+    Private Sub KryptonCheckBox129_DisDesktopClean() Handles KryptonCheckBox129.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox129.Checked = True Then
 
@@ -126,7 +126,7 @@ Partial Public Class Form1
     ''' The path spells "System" where the others use "SYSTEM". Registry paths are not
     ''' case-sensitive, so this is the same hive.
     ''' </summary>
-    Private Sub KryptonCheckBox130_IEEE()
+    Private Sub KryptonCheckBox130_IEEE() Handles KryptonCheckBox130.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox130.Checked = True Then
 
@@ -140,7 +140,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Checked writes 1 to FriendlyTree and unchecked writes 0.
     ''' </summary>
-    Private Sub KryptonCheckBox132_AutoExplorerExpand()
+    Private Sub KryptonCheckBox132_AutoExplorerExpand() Handles KryptonCheckBox132.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox132.Checked = True Then
 
@@ -155,7 +155,7 @@ Partial Public Class Form1
     ''' Checked writes 0 to NoAutoRebootWithLoggedOnUsers and unchecked writes 1, the reverse of the
     ''' usual checked-means-1 pattern.
     ''' </summary>
-    Private Sub KryptonCheckBox133_StopWinUpdRestarts()
+    Private Sub KryptonCheckBox133_StopWinUpdRestarts() Handles KryptonCheckBox133.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox133.Checked = True Then
 
@@ -168,7 +168,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub KryptonCheckBox134_AutoCompleteMode()
+    Private Sub KryptonCheckBox134_AutoCompleteMode() Handles KryptonCheckBox134.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox134.Checked = True Then
 
@@ -184,7 +184,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Checked writes 1 to PersistBrowsers and unchecked writes 0, under Explorer\Advanced.
     ''' </summary>
-    Private Sub KryptonCheckBox135_RestoreFolder()
+    Private Sub KryptonCheckBox135_RestoreFolder() Handles KryptonCheckBox135.CheckedChanged
         If chekakia = True Then
             If KryptonCheckBox135.Checked = True Then
 
@@ -198,7 +198,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Checked writes 1 to SeparateProcess and unchecked writes 0, per user.
     ''' </summary>
-    Private Sub kryptoncheckbox114_FolderSeperated()
+    Private Sub kryptoncheckbox114_FolderSeperated() Handles kryptoncheckbox114.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox114.Checked = True Then
 
@@ -213,7 +213,7 @@ Partial Public Class Form1
     ''' DesktopProcess sits directly under the Explorer key, not under Advanced like SeparateProcess
     ''' above.
     ''' </summary>
-    Private Sub kryptoncheckbox116_DesktopSeperated()
+    Private Sub kryptoncheckbox116_DesktopSeperated() Handles kryptoncheckbox116.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox116.Checked = True Then
 
@@ -224,7 +224,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox113_CheckedChanged()
+    Private Sub kryptoncheckbox113_CheckedChanged() Handles kryptoncheckbox113.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox113.Checked = True Then
 
@@ -241,7 +241,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Checked writes 1 to DisableThumbnailCache and unchecked writes 0.
     ''' </summary>
-    Private Sub kryptoncheckbox115_DisableTumbnails()
+    Private Sub kryptoncheckbox115_DisableTumbnails() Handles kryptoncheckbox115.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox115.Checked = True Then
 
@@ -256,7 +256,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Checked writes 0 to both WMI values and unchecked writes 1 to both.
     ''' </summary>
-    Private Sub kryptoncheckbox117_WMILog()
+    Private Sub kryptoncheckbox117_WMILog() Handles kryptoncheckbox117.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox117.Checked = True Then
 
@@ -277,7 +277,7 @@ Partial Public Class Form1
     ''' before, so a service that was set to manual (3) comes back as automatic. Only the stored
     ''' start type changes; nothing here stops or starts the running service.
     ''' </summary>
-    Private Sub kryptoncheckbox40_UPNP()
+    Private Sub kryptoncheckbox40_UPNP() Handles kryptoncheckbox40.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox40.Checked = True Then
 
@@ -290,7 +290,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox38_WireZero()
+    Private Sub kryptoncheckbox38_WireZero() Handles kryptoncheckbox38.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox38.Checked = True Then
 
@@ -301,7 +301,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox43_Indexing()
+    Private Sub kryptoncheckbox43_Indexing() Handles kryptoncheckbox43.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox43.Checked = True Then
 
@@ -312,7 +312,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox35_XpBurn()
+    Private Sub kryptoncheckbox35_XpBurn() Handles kryptoncheckbox35.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox35.Checked = True Then
 
@@ -323,7 +323,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox41_SystemRestore()
+    Private Sub kryptoncheckbox41_SystemRestore() Handles kryptoncheckbox41.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox41.Checked = True Then
 
@@ -334,7 +334,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox37_Ups()
+    Private Sub kryptoncheckbox37_Ups() Handles kryptoncheckbox37.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox37.Checked = True Then
 
@@ -345,7 +345,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox47_Help()
+    Private Sub kryptoncheckbox47_Help() Handles kryptoncheckbox47.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox47.Checked = True Then
 
@@ -356,7 +356,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox48_ErrorReport()
+    Private Sub kryptoncheckbox48_ErrorReport() Handles kryptoncheckbox48.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox48.Checked = True Then
 
@@ -367,7 +367,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox91_SerialNumber()
+    Private Sub kryptoncheckbox91_SerialNumber() Handles kryptoncheckbox91.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox91.Checked = True Then
 
@@ -378,7 +378,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox92_SecCenter()
+    Private Sub kryptoncheckbox92_SecCenter() Handles kryptoncheckbox92.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox92.Checked = True Then
 
@@ -389,7 +389,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox93_WMI()
+    Private Sub kryptoncheckbox93_WMI() Handles kryptoncheckbox93.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox93.Checked = True Then
 
@@ -400,7 +400,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox86_Alerter()
+    Private Sub kryptoncheckbox86_Alerter() Handles kryptoncheckbox86.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox86.Checked = True Then
 
@@ -411,7 +411,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox44_Firewall()
+    Private Sub kryptoncheckbox44_Firewall() Handles kryptoncheckbox44.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox44.Checked = True Then
 
@@ -422,7 +422,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox32_Time()
+    Private Sub kryptoncheckbox32_Time() Handles kryptoncheckbox32.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox32.Checked = True Then
 
@@ -433,7 +433,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox36_Update()
+    Private Sub kryptoncheckbox36_Update() Handles kryptoncheckbox36.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox36.Checked = True Then
 
@@ -444,7 +444,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox34_RemoteAss()
+    Private Sub kryptoncheckbox34_RemoteAss() Handles kryptoncheckbox34.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox34.Checked = True Then
 
@@ -455,7 +455,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox39_Qos()
+    Private Sub kryptoncheckbox39_Qos() Handles kryptoncheckbox39.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox39.Checked = True Then
 
@@ -466,7 +466,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox33_Messenger()
+    Private Sub kryptoncheckbox33_Messenger() Handles kryptoncheckbox33.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox33.Checked = True Then
 
@@ -477,7 +477,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox42_RemoteReg()
+    Private Sub kryptoncheckbox42_RemoteReg() Handles kryptoncheckbox42.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox42.Checked = True Then
 
@@ -488,7 +488,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox87_Server()
+    Private Sub kryptoncheckbox87_Server() Handles kryptoncheckbox87.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox87.Checked = True Then
 
@@ -499,7 +499,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox88_Workstasion()
+    Private Sub kryptoncheckbox88_Workstasion() Handles kryptoncheckbox88.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox88.Checked = True Then
 
@@ -510,7 +510,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox90_NetMeeting()
+    Private Sub kryptoncheckbox90_NetMeeting() Handles kryptoncheckbox90.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox90.Checked = True Then
 
@@ -521,7 +521,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub kryptoncheckbox89_Backround()
+    Private Sub kryptoncheckbox89_Backround() Handles kryptoncheckbox89.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox89.Checked = True Then
 
@@ -535,7 +535,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Label54 always shows the slider value. Only the registry write depends on chekakia.
     ''' </summary>
-    Private Sub TrackBar1_StartMenu()
+    Private Sub TrackBar1_StartMenu() Handles TrackBar1.Scroll
         Label54.Text = TrackBar1.Value
         If chekakia = True Then
             ' TrackBar.Value is an Integer, so SetValue stores a DWord here, unlike the Decimal
@@ -548,7 +548,7 @@ Partial Public Class Form1
     ''' Checked writes 1 to NoSimpleStartMenu under the per-user Policies\Explorer key. SetValue
     ''' creates that key if absent.
     ''' </summary>
-    Private Sub kryptoncheckbox94_ClasicMenu()
+    Private Sub kryptoncheckbox94_ClasicMenu() Handles kryptoncheckbox94.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox94.Checked = True Then
 
@@ -564,7 +564,7 @@ Partial Public Class Form1
     ''' Checked writes 0 to NoUserNameInStartMenu, so a ticked box means the name is shown.
     ''' Unchecked writes 1.
     ''' </summary>
-    Private Sub kryptoncheckbox96_UserName()
+    Private Sub kryptoncheckbox96_UserName() Handles kryptoncheckbox96.CheckedChanged
         If chekakia = True Then
             If kryptoncheckbox96.Checked = True Then
 

@@ -1,0 +1,35 @@
+Public Class JoinedHandlerTests
+    Inherits FormTest
+
+    Private Const Advanced As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
+    Private Const MemoryManagement As String = "SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management"
+
+    <Test>
+    Public Sub CheckBoxWritesTheTweakAndUncheckingWritesTheDefault()
+        Form.KryptonCheckBox132.Checked = True
+        Assert.AreEqual(1, UserValue(Advanced, "FriendlyTree"))
+        Form.KryptonCheckBox132.Checked = False
+        Assert.AreEqual(0, UserValue(Advanced, "FriendlyTree"))
+    End Sub
+
+    <Test>
+    Public Sub ChangesBeforeTheWindowIsShownWriteNothing()
+        Form.Dispose()
+        Form = New StartPath().CreateMainForm()
+        Form.kryptoncheckbox7.Checked = True
+        Form.Show()
+        Application.DoEvents()
+        Assert.IsNull(MachineValue(MemoryManagement, "ClearPageFileAtShutdown"))
+    End Sub
+
+    <Test>
+    Public Sub IoPagePresetTypedValueAndEmptyBox()
+        Form.ComboBox2.SelectedIndex = 1
+        Assert.IsTrue(Form.kryptoncheckbox10.Checked)
+        Assert.AreEqual(16384, MachineValue(MemoryManagement, "IOPageLockLimit"))
+        Form.ComboBox2.SelectedIndex = 5
+        Assert.AreEqual(0, MachineValue(MemoryManagement, "IOPageLockLimit"))
+        Form.TextBox1.Text = "12288"
+        Assert.AreEqual(12288, MachineValue(MemoryManagement, "IOPageLockLimit"))
+    End Sub
+End Class
