@@ -40,6 +40,12 @@ Public MustInherit Class FormTest
         Form.Dispose()
     End Sub
 
+    ''' <summary>Clicks a control as the mouse does: a check button toggles, then Click is raised.</summary>
+    Protected Shared Sub Click(ByVal control As Control)
+        control.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
     Protected Shared Function MachineValue(ByVal key As String, ByVal name As String) As Object
         Return Registry.GetValue("HKEY_LOCAL_MACHINE\" & key, name, Nothing)
     End Function
