@@ -1,6 +1,7 @@
 ' Stand-in for the Krypton Toolkit (ComponentFactory.Krypton.Toolkit), which no package
 ' registry here serves. Each control is the matching Windows Forms control; Values carries
 ' the text and image that Krypton keeps apart from the control, and palettes are not drawn.
+' Check boxes, radio buttons and labels size themselves to their text, as Krypton's do.
 
 Public Enum PaletteMode
     [Global]
@@ -136,6 +137,7 @@ Public Class KryptonCheckBox
 
     Public Sub New()
         Values = New ContentValues(Me)
+        AutoSize = True
     End Sub
 End Class
 
@@ -146,6 +148,7 @@ Public Class KryptonRadioButton
 
     Public Sub New()
         Values = New ContentValues(Me)
+        AutoSize = True
     End Sub
 End Class
 
@@ -157,6 +160,7 @@ Public Class KryptonLabel
 
     Public Sub New()
         Values = New ContentValues(Me)
+        AutoSize = True
     End Sub
 End Class
 
@@ -168,6 +172,7 @@ Public Class KryptonLinkLabel
 
     Public Sub New()
         Values = New ContentValues(Me)
+        AutoSize = True
     End Sub
 End Class
 
