@@ -46,6 +46,31 @@ Public MustInherit Class FormTest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Runs an action that shows a message box, closes the box and returns its text.</summary>
+    Protected Shared Function MessageOf(ByVal action As Action) As String
+        Dim text As String = Nothing
+        Dim answer As New Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms
+                                        If open.GetType().Name = "MessageBoxForm" Then
+                                            answer.Stop()
+                                            text = CStr(open.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(open))
+                                            open.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        answer.Start()
+        action()
+        Dim giveUp As Date = Date.Now.AddSeconds(30)
+        While text Is Nothing AndAlso Date.Now < giveUp
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        answer.Stop()
+        Return text
+    End Function
+
     Protected Shared Function MachineValue(ByVal key As String, ByVal name As String) As Object
         Return Registry.GetValue("HKEY_LOCAL_MACHINE\" & key, name, Nothing)
     End Function

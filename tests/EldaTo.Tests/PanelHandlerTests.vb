@@ -67,8 +67,9 @@ Public Class PanelHandlerTests
 
     <Test>
     Public Sub BoxValueIsWrittenOnlyWhileItsCheckBoxIsChecked()
+        Registry.SetValue("HKEY_CURRENT_USER\" & WindowMetrics, "Shell Icon Size", "30")
         Form.NumericUpDown5.Value = 48
-        Assert.IsNull(UserValue(WindowMetrics, "Shell Icon Size"))
+        Assert.AreEqual("30", UserValue(WindowMetrics, "Shell Icon Size"))
         Form.kryptoncheckbox109.Checked = True
         Assert.AreEqual("48", UserValue(WindowMetrics, "Shell Icon Size"))
         Form.NumericUpDown5.Value = 40
