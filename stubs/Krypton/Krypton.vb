@@ -3,30 +3,16 @@
 ' the text and image that Krypton keeps apart from the control, and palettes are not drawn.
 ' Check boxes, radio buttons and labels size themselves to their text, as Krypton's do.
 
+' The designer sets these by number; only the names it writes out are declared.
 Public Enum PaletteMode
     [Global]
-    ProfessionalSystem
-    ProfessionalOffice2003
-    Office2007Blue
-    Office2007Silver
-    Office2007Black
-    SparkleBlue
-    Custom
 End Enum
 
 Public Enum PaletteModeManager
     ProfessionalSystem
-    ProfessionalOffice2003
-    Office2007Blue
-    Office2007Silver
-    Office2007Black
-    SparkleBlue
-    Custom
 End Enum
 
-' The designer sets these by number; the names it uses by name are the ones listed.
 Public Enum PaletteBackStyle
-    PanelClient = 7
     PanelCustom1 = 9
 End Enum
 
@@ -35,7 +21,6 @@ Public Enum HeaderStyle
 End Enum
 
 Public Enum LabelStyle
-    NormalControl = 0
     NormalPanel = 2
 End Enum
 
@@ -49,31 +34,21 @@ Public Class ContentValues
         Me.owner = owner
     End Sub
 
-    Public Property Text() As String
-        Get
-            Return mainText
-        End Get
+    Public WriteOnly Property Text() As String
         Set(ByVal value As String)
             mainText = value
             owner.Text = mainText & extra
         End Set
     End Property
 
-    Public Property ExtraText() As String
-        Get
-            Return extra
-        End Get
+    Public WriteOnly Property ExtraText() As String
         Set(ByVal value As String)
             extra = value
             owner.Text = mainText & extra
         End Set
     End Property
 
-    Public Property Image() As Image
-        Get
-            If TypeOf owner Is ButtonBase Then Return DirectCast(owner, ButtonBase).Image
-            Return DirectCast(owner, Label).Image
-        End Get
+    Public WriteOnly Property Image() As Image
         Set(ByVal value As Image)
             If TypeOf owner Is ButtonBase Then
                 DirectCast(owner, ButtonBase).Image = value
@@ -109,7 +84,6 @@ Public Class KryptonButton
     Inherits Button
 
     Public ReadOnly Property Values As ContentValues
-    Public Property PaletteMode As PaletteMode
 
     Public Sub New()
         Values = New ContentValues(Me)
@@ -183,19 +157,13 @@ Public Class HeaderValues
         Me.header = header
     End Sub
 
-    Public Property Heading() As String
-        Get
-            Return header.Text
-        End Get
+    Public WriteOnly Property Heading() As String
         Set(ByVal value As String)
             header.Text = value
         End Set
     End Property
 
-    Public Property Image() As Image
-        Get
-            Return header.Image
-        End Get
+    Public WriteOnly Property Image() As Image
         Set(ByVal value As Image)
             header.Image = value
         End Set
@@ -222,10 +190,7 @@ Public Class KryptonHeaderGroup
 
     Private headerShown As Boolean = True
 
-    Public Property HeaderVisiblePrimary() As Boolean
-        Get
-            Return headerShown
-        End Get
+    Public WriteOnly Property HeaderVisiblePrimary() As Boolean
         Set(ByVal value As Boolean)
             headerShown = value
             header.Visible = value
@@ -264,9 +229,6 @@ Public Class KryptonManager
     Inherits Component
 
     Public Property GlobalPaletteMode As PaletteModeManager
-
-    Public Sub New()
-    End Sub
 
     Public Sub New(ByVal container As IContainer)
         container.Add(Me)
