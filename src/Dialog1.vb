@@ -7,8 +7,8 @@ Public Class Dialog1
 
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
 
-        ' Cases are tested top-down, so exact speeds must stay above the range cases. A speed
-        ' between them, such as 500, skips 512 and lands in Is < 2500, giving 128480.
+        ' Cases are tested top-down, so a speed between two listed steps, such as 500, takes the
+        ' window of the lower step.
         Select Case TrackBar1.Value
 
             Case 56
@@ -16,16 +16,16 @@ Public Class Dialog1
             Case Is < 384
                 Form1.TextBox9.Text = "17520"
 
-            Case 384
+            Case Is < 512
                 Form1.TextBox9.Text = "24820"
-            Case 512
+            Case Is < 640
                 Form1.TextBox9.Text = "32120"
 
-            Case 640
+            Case Is < 768
                 Form1.TextBox9.Text = "40880"
-            Case 768
+            Case Is < 1024
                 Form1.TextBox9.Text = "48180"
-            Case 1024
+            Case Is < 1280
                 Form1.TextBox9.Text = "64240"
             Case 1280
                 Form1.TextBox9.Text = "128480"

@@ -5,20 +5,28 @@ Public Class InternetHandlerTests
     Private Const Tcpip As String = "SYSTEM\CurrentControlSet\Services\Tcpip\Parameters"
     Private Const Afd As String = "SYSTEM\CurrentControlSet\Services\AFD\Parameters"
 
-    <Test>
-    Public Sub InternetBoosterTakesTheWindowSizeOfTheChosenSpeed()
+    ''' <summary>Opens the speed dialog with KryptonButton11, picks the speed and presses OK.</summary>
+    Private Sub ChooseSpeed(ByVal speed As Integer)
         Dim answer As New Timer With {.Interval = 50}
         AddHandler answer.Tick, Sub()
                                     answer.Stop()
-                                    EldaTo.My.MyProject.Forms.Dialog1.TrackBar1.Value = 1024
+                                    EldaTo.My.MyProject.Forms.Dialog1.TrackBar1.Value = speed
                                     Click(EldaTo.My.MyProject.Forms.Dialog1.KryptonButton1)
                                 End Sub
         answer.Start()
         Click(Form.KryptonButton11)
+    End Sub
+
+    <Test>
+    Public Sub InternetBoosterTakesTheWindowSizeOfTheChosenSpeed()
+        ChooseSpeed(1024)
         Assert.AreEqual("64240", Form.TextBox9.Text)
         Form.kryptoncheckbox23.Checked = True
         Click(Form.KryptonButton2)
         Assert.AreEqual(64240, MachineValue(Tcpip, "TcpWindowSize"))
+        ' A speed between two listed steps takes the window of the lower step.
+        ChooseSpeed(500)
+        Assert.AreEqual("24820", Form.TextBox9.Text)
     End Sub
 
     <Test>
