@@ -51,7 +51,8 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' kryptoncheckbox10_IoPage, ComboBox2_IoOptions and TextBox1_IoText write IOPageLockLimit by
-    ''' the same rule: 0 when unchecked or when the box is empty, otherwise the box text.
+    ''' the same rule: 0 when unchecked or when the box is empty, otherwise the box text. Typed
+    ''' text that is no whole number, or too large for one, writes nothing.
     ''' </summary>
     Private Sub kryptoncheckbox10_IoPage() Handles kryptoncheckbox10.CheckedChanged
         If kryptoncheckbox10.Checked = True Then
@@ -127,14 +128,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox1_IoText() Handles TextBox1.TextChanged
+        Dim typed As Integer
         If chekakia = True Then
             If kryptoncheckbox10.Checked = True Then
                 If TextBox1.Text = "" Then
 
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IOPageLockLimit", "0", RegistryValueKind.DWord)
-                Else
+                ElseIf Integer.TryParse(TextBox1.Text, typed) Then
 
-                    My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IOPageLockLimit", TextBox1.Text, RegistryValueKind.DWord)
+                    My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", "IOPageLockLimit", typed, RegistryValueKind.DWord)
                 End If
             Else
 
@@ -343,7 +345,7 @@ Partial Public Class Form1
             Else
                 ' Unchecking removes EnableUDMA66 outright instead of writing 0.
                 Using key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Class\{4D36E96A-E325-11CE-BFC1-08002BE10318}\0000", True)
-                    key.DeleteValue("EnableUDMA66", False)
+                    If key IsNot Nothing Then key.DeleteValue("EnableUDMA66", False)
                 End Using
             End If
         End If

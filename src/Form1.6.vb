@@ -152,8 +152,8 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Checked writes 0 to NoAutoRebootWithLoggedOnUsers and unchecked writes 1, the reverse of the
-    ''' usual checked-means-1 pattern.
+    ''' Checked writes 1 to NoAutoRebootWithLoggedOnUsers, so Windows Update does not restart the
+    ''' computer while a user is logged on, and unchecked writes 0.
     ''' </summary>
     Private Sub KryptonCheckBox133_StopWinUpdRestarts() Handles KryptonCheckBox133.CheckedChanged
         If chekakia = True Then
@@ -161,10 +161,10 @@ Partial Public Class Form1
 
                 ' SetValue creates the Policies\Microsoft\Windows\WindowsUpdate\AU key if it does
                 ' not yet exist, so this works on a machine that has no such policy key.
-                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate\AU", "NoAutoRebootWithLoggedOnUsers", "0", RegistryValueKind.DWord)
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate\AU", "NoAutoRebootWithLoggedOnUsers", "1", RegistryValueKind.DWord)
             Else
 
-                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate\AU", "NoAutoRebootWithLoggedOnUsers", "1", RegistryValueKind.DWord)
+                My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate\AU", "NoAutoRebootWithLoggedOnUsers", "0", RegistryValueKind.DWord)
             End If
         End If
     End Sub
