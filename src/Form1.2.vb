@@ -124,7 +124,7 @@ Partial Public Class Form1
         Me.KryptonLinkLabel17.Size = New System.Drawing.Size(114, 20)
         Me.KryptonLinkLabel17.TabIndex = 1
         Me.KryptonLinkLabel17.Values.Image = CType(resources.GetObject("KryptonLinkLabel17.Values.Image"), System.Drawing.Image)
-        Me.KryptonLinkLabel17.Values.Text = "Services Tweaks"
+        Me.KryptonLinkLabel17.Values.Text = "System Tweaks"
         Me.KryptonLinkLabel18.Location = New System.Drawing.Point(14, 12)
         Me.KryptonLinkLabel18.Name = "KryptonLinkLabel18"
         Me.KryptonLinkLabel18.Size = New System.Drawing.Size(140, 20)

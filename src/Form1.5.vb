@@ -272,6 +272,7 @@ Partial Public Class Form1
                 ' Creates a subkey with the same name in addition to the value above. The Else
                 ' branch only writes 0 and leaves this subkey in place.
                 autoload = My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\AlwaysUnloadDll")
+                autoload.Close()
             Else
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", "AlwaysUnloadDLL", "0", RegistryValueKind.DWord)
             End If
