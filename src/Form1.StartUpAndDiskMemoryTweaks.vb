@@ -16,8 +16,8 @@ Partial Public Class Form1
         Try
             ' A missing value defaults to "0", which counts as a first run. A non-numeric value
             ' makes CInt throw, and the Catch skips the prompt.
-            Dim wisperV As Integer = CInt(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools\EldaTo", "FormValue", "0"))
-            If wisperV = 0 Then
+            Dim formValue As Integer = CInt(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools\EldaTo", "FormValue", "0"))
+            If formValue = 0 Then
                 Dim result As MsgBoxResult = MsgBox("This is the first time you are running Gartalin XP Tweak. It is recommended to take a backup of your registry, before applying any tweaks to your computer. Do you like to take a backup now?", MsgBoxStyle.OkCancel, "Gartalin Registry Backup")
                 If result = MsgBoxResult.Ok Then
                     ' The backup tool is looked for beside this executable. If it cannot be
@@ -397,15 +397,15 @@ Partial Public Class Form1
         ' Indexes 0 to 3 map to reservation values 1 to 4. Any other index, including -1 for no
         ' selection, falls back to 1.
         If ComboBox6.SelectedIndex = 0 Then
-            mft = CStr(1)
+            mft = "1"
         ElseIf ComboBox6.SelectedIndex = 1 Then
-            mft = CStr(2)
+            mft = "2"
         ElseIf ComboBox6.SelectedIndex = 2 Then
-            mft = CStr(3)
+            mft = "3"
         ElseIf ComboBox6.SelectedIndex = 3 Then
-            mft = CStr(4)
+            mft = "4"
         Else
-            mft = CStr(1)
+            mft = "1"
         End If
         If chekakia = True Then
             If kryptoncheckbox30.Checked = True Then
