@@ -1,4 +1,4 @@
-Public Class JoinedHandlerTests
+Public Class SystemAndDiskMemoryHandlerTests
     Inherits FormTest
 
     Private Const Advanced As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
